@@ -19,6 +19,11 @@ Public Class Form1
     ''' Indexed (row, column), so höhe may not exceed 1000 and breite may not exceed 1300.
     ''' </summary>
     Dim array4(1000, 1300) As Int32
+    ''' <summary>
+    ''' The palette: red, green and blue in columns 1 to 3. Rows run to 256 because zeichne and
+    ''' auslese read entry farbwert - 255 for farbwert up to 511.
+    ''' </summary>
+    Dim farbarray(256, 3) As Int16
     Dim jumpwert As Integer
     Dim xxx As Double
     Dim yyy As Double
@@ -230,10 +235,10 @@ Public Class Form1
             ProgressBar1.Value = Math.Min(ProgressBar1.Maximum, ProgressBar1.Value + CInt(12000 / breite))
         Next yyy
 
-        TextBox14.Text = CStr(breite * zoom)
-        TextBox13.Text = CStr(höhe * zoom)
-        TextBox16.Text = CStr(xoffset + breite * zoom)
-        TextBox15.Text = CStr(offset + höhe * zoom)
+        TextBox14.Text = CStr(höhe * zoom)
+        TextBox13.Text = CStr(breite * zoom)
+        TextBox16.Text = CStr(xoffset + höhe * zoom)
+        TextBox15.Text = CStr(offset + breite * zoom)
         ' In the deferred display the whole image is built from array4 in one pass after all
         ' columns are done.
         If darstellung = -1 Then auslese()
@@ -253,9 +258,7 @@ Public Class Form1
         TextBox2.Text = CInt(800)
         TextBox3.Text = CInt(400)
         TextBox4.Text = CInt(0)
-        ' The comma is the decimal separator here, so CDbl reads this as 0.008 only under a
-        ' culture that uses a comma.
-        TextBox6.Text = "0,008"
+        TextBox6.Text = CStr(0.008)
         TextBox7.Text = CInt(2000)
         TextBox5.Text = CInt(200)
         TextBox8.Text = CInt(8)
@@ -492,7 +495,7 @@ Public Class Form1
         r = e.Y
         PictureBox1.Image = bmp
         Timer1.Enabled = True
-        PictureBox1.CreateGraphics.DrawRectangle(New Pen(Color.FromArgb(255, 255, 255)), l, r, breite / 2, höhe / 2)
+        PictureBox1.CreateGraphics.DrawRectangle(New Pen(Color.FromArgb(255, 255, 255)), l, r, breite \ 2, höhe \ 2)
     End Sub
 
     Private Sub PictureBox1_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox1.MouseMove
@@ -503,7 +506,7 @@ Public Class Form1
             ' Setting the image repaints the box and wipes the previous frame. The timer then
             ' draws the frame again 50 ms later, after that repaint.
             PictureBox1.Image = bmp
-            PictureBox1.CreateGraphics.DrawRectangle(New Pen(Color.FromArgb(255, 255, 255)), l, r, breite / 2, höhe / 2)
+            PictureBox1.CreateGraphics.DrawRectangle(New Pen(Color.FromArgb(255, 255, 255)), l, r, breite \ 2, höhe \ 2)
         End If
     End Sub
 
@@ -525,7 +528,7 @@ Public Class Form1
     End Sub
 
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
-        PictureBox1.CreateGraphics.DrawRectangle(New Pen(Color.FromArgb(255, 255, 255)), l, r, breite / 2, höhe / 2)
+        PictureBox1.CreateGraphics.DrawRectangle(New Pen(Color.FromArgb(255, 255, 255)), l, r, breite \ 2, höhe \ 2)
         Timer1.Enabled = False
     End Sub
     Private Sub paste()
