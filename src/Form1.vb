@@ -213,7 +213,9 @@ Public Class Form1
                     ' Mode 6 draws its own pixel and writes bmp here. That is why zeichne is
                     ' skipped for it below.
                     If darstellung = 1 Then
-                        PictureBox1.CreateGraphics.FillRectangle(New SolidBrush(Color.FromArgb(rot, grün, blau)), New Rectangle(CInt(yyy), CInt(xxx), 1, 1))
+                        Using pinsel As New SolidBrush(Color.FromArgb(rot, grün, blau)), grafik As Graphics = PictureBox1.CreateGraphics
+                            grafik.FillRectangle(pinsel, New Rectangle(CInt(yyy), CInt(xxx), 1, 1))
+                        End Using
                         bmp.SetPixel(CInt(yyy), CInt(xxx), Color.FromArgb(255, rot, grün, blau))
                     End If
 
@@ -371,7 +373,7 @@ Public Class Form1
     ''' <summary>
     ''' Clears all 256 entries first, then reads 256 entries of three Int16 values, in the order
     ''' red, green, blue. BinaryReader reads them little-endian, so the file must hold at least 1536
-    ''' bytes.
+    ''' bytes; a file that can't be opened or is shorter is reported in a message box.
     ''' </summary>
     Private Sub lade()
         n = 0
@@ -382,19 +384,24 @@ Public Class Form1
             n = n + 1
         Loop Until n > 255
 
-        Dim filestream As IO.FileStream
+        Dim filestream As IO.FileStream = Nothing
         Dim binreader As IO.BinaryReader
-        'Open the binary color file
-        filestream = New IO.FileStream(pfad, IO.FileMode.OpenOrCreate, IO.FileAccess.Read)  'Object of filestream (in order to open the file)
-        binreader = New IO.BinaryReader(filestream) 'Object of binary  reader
-
         Dim x As Integer, y As Integer
-        For x = 0 To 255
-            For y = 1 To 3
-                farbarray(x, y) = binreader.ReadInt16
+        Try
+            'Open the binary color file
+            filestream = New IO.FileStream(pfad, IO.FileMode.OpenOrCreate, IO.FileAccess.Read)  'Object of filestream (in order to open the file)
+            binreader = New IO.BinaryReader(filestream) 'Object of binary  reader
+
+            For x = 0 To 255
+                For y = 1 To 3
+                    farbarray(x, y) = binreader.ReadInt16
+                Next
             Next
-        Next
-        filestream.Close()
+        Catch ex As IO.IOException
+            MsgBox(pfad & ": " & ex.Message)
+        Finally
+            If filestream IsNot Nothing Then filestream.Close()
+        End Try
     End Sub
 
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
@@ -562,7 +569,9 @@ Public Class Form1
             grün = farbarray(farbwert - 512, 2)
             blau = farbarray(farbwert - 512, 3)
         End If
-        PictureBox1.CreateGraphics.FillRectangle(New SolidBrush(Color.FromArgb(rot, grün, blau)), New Rectangle(CInt(yyy), CInt(xxx), 1, 1))
+        Using pinsel As New SolidBrush(Color.FromArgb(rot, grün, blau)), grafik As Graphics = PictureBox1.CreateGraphics
+            grafik.FillRectangle(pinsel, New Rectangle(CInt(yyy), CInt(xxx), 1, 1))
+        End Using
         ' For mode 6 rechne has already written bmp with its own colours.
         If graphmode < 6 Then bmp.SetPixel(CInt(yyy), CInt(xxx), Color.FromArgb(255, rot, grün, blau))
     End Sub

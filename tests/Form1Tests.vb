@@ -240,6 +240,23 @@ Public Class Form1Tests
             f.Button1.PerformClick()
             Assert.Equal(Rgb(100, grün, 155), Pixel(1, 1))
         Next
+
+        ' An empty file, as lade leaves for a missing one, is reported in a message box and left closed.
+        Using New IO.FileStream("C:\data\color3.dat", IO.FileMode.Create)
+        End Using
+        Dim meldungen = 0
+        Dim uhr As New Timer With {.Interval = 100}
+        AddHandler uhr.Tick, Sub()
+                                 For Each fenster As Form In Application.OpenForms
+                                     If fenster IsNot f Then meldungen += 1 : fenster.Close() : Exit For
+                                 Next
+                             End Sub
+        uhr.Start()
+        f.Button10.PerformClick()
+        uhr.Stop()
+        Assert.Equal(1, meldungen)
+        Using New IO.FileStream("C:\data\color3.dat", IO.FileMode.Open, IO.FileAccess.ReadWrite, IO.FileShare.None)
+        End Using
     End Sub
 
     <Fact>
