@@ -18,15 +18,15 @@ Public Class Form1
     ''' <summary>
     ''' Indexed (row, column), so höhe may not exceed 1000 and breite may not exceed 1300.
     ''' </summary>
-    Dim array4(1000, 1300) As Int32
+    Dim farbwerte(1000, 1300) As Int32
     ''' <summary>
     ''' The palette: red, green and blue in columns 1 to 3. Rows run to 256 because zeichne and
     ''' auslese read entry farbwert - 255 for farbwert up to 511.
     ''' </summary>
     Dim farbarray(256, 3) As Int16
     Dim jumpwert As Integer
-    Dim xxx As Double
-    Dim yyy As Double
+    Dim zeile As Double
+    Dim spalte As Double
     Dim zoom As Double
     Dim breite As Integer
     Dim höhe As Integer
@@ -38,15 +38,15 @@ Public Class Form1
     Dim schwelle As Integer
     Dim farbfaktor As Double
     Dim threshold2 As Integer
-    Dim offset As Double
+    Dim xoffset As Double
     Dim press As Integer
     Dim m_X1 As Integer
     Dim m_Y1 As Integer
-    Dim l As Integer
-    Dim r As Integer
+    Dim links As Integer
+    Dim oben As Integer
     Dim xneu As Double
     Dim yneu As Double
-    Dim xoffset As Double
+    Dim yoffset As Double
     Dim palette As Integer
     Dim pfad As String
     Dim startx As Double, starty As Double, endx As Double, endy As Double
@@ -97,31 +97,31 @@ Public Class Form1
         End If
         innenschleife = CInt(TextBox5.Text)
         farbfaktor = CDbl(TextBox8.Text)
-        offset = CDbl(TextBox11.Text)
-        xoffset = CDbl(TextBox12.Text)
+        xoffset = CDbl(TextBox11.Text)
+        yoffset = CDbl(TextBox12.Text)
         mixred = CInt(TextBox9.Text)
         mixgreen = CInt(TextBox10.Text)
         mixblue = CInt(TextBox17.Text)
         ProgressBar1.Value = 0
 
-        For yyy = 1 To breite
+        For spalte = 1 To breite
             ' DoEvents lets the Stop button set ende while the loop runs. The flag is checked only
             ' once per column.
             Application.DoEvents()
             If ende = 1 Then
                 Exit For
             End If
-            ' u grows by zoom each column, so column k uses k*zoom + offset. With the defaults
-            ' (zoom 0,008, offset -8), column 1 gives -7.992 and column 800 gives -1.6.
+            ' u grows by zoom each column, so column k uses k*zoom + xoffset. With the defaults
+            ' (zoom 0,008, xoffset -8), column 1 gives -7.992 and column 800 gives -1.6.
             u = u + zoom
             ' modus picks which parameter the column drives: a when 0, c when 1. The other one
             ' keeps its value (c starts at 20).
-            If modus = 0 Then a = u + offset
-            If modus = 1 Then c = u + offset
-            For xxx = 1 To höhe
+            If modus = 0 Then a = u + xoffset
+            If modus = 1 Then c = u + xoffset
+            For zeile = 1 To höhe
 
                 v = v + zoom
-                b = v + xoffset
+                b = v + yoffset
                 trigger = 0
                 ' xx is Decimal, so a Double outside the Decimal range or NaN raises
                 ' OverflowException when assigned to it.
@@ -214,19 +214,19 @@ Public Class Form1
                     ' skipped for it below.
                     If darstellung = 1 Then
                         Using pinsel As New SolidBrush(Color.FromArgb(rot, grün, blau)), grafik As Graphics = PictureBox1.CreateGraphics
-                            grafik.FillRectangle(pinsel, New Rectangle(CInt(yyy), CInt(xxx), 1, 1))
+                            grafik.FillRectangle(pinsel, New Rectangle(CInt(spalte), CInt(zeile), 1, 1))
                         End Using
-                        bmp.SetPixel(CInt(yyy), CInt(xxx), Color.FromArgb(255, rot, grün, blau))
+                        bmp.SetPixel(CInt(spalte), CInt(zeile), Color.FromArgb(255, rot, grün, blau))
                     End If
 
                 End If
 
 
-                array4(xxx, yyy) = farbwert
+                farbwerte(zeile, spalte) = farbwert
                 If darstellung = 1 And graphmode < 6 Then
                     zeichne()
                 End If
-            Next xxx
+            Next zeile
             ' v must restart at 0 for every column, otherwise rows would keep counting on from the
             ' previous column.
             b = 0
@@ -235,13 +235,13 @@ Public Class Form1
             ' column. Math.Min stops rounding from overshooting. Example: breite 700 adds 17 per
             ' column and ends at 11900.
             ProgressBar1.Value = Math.Min(ProgressBar1.Maximum, ProgressBar1.Value + CInt(12000 / breite))
-        Next yyy
+        Next spalte
 
         TextBox14.Text = CStr(höhe * zoom)
         TextBox13.Text = CStr(breite * zoom)
-        TextBox16.Text = CStr(xoffset + höhe * zoom)
-        TextBox15.Text = CStr(offset + breite * zoom)
-        ' In the deferred display the whole image is built from array4 in one pass after all
+        TextBox16.Text = CStr(yoffset + höhe * zoom)
+        TextBox15.Text = CStr(xoffset + breite * zoom)
+        ' In the deferred display the whole image is built from farbwerte in one pass after all
         ' columns are done.
         If darstellung = -1 Then auslese()
 
@@ -498,22 +498,22 @@ Public Class Form1
     ''' </summary>
     Private Sub PictureBox1_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox1.MouseDown
         press = 1
-        l = e.X
-        r = e.Y
+        links = e.X
+        oben = e.Y
         PictureBox1.Image = bmp
         Timer1.Enabled = True
-        PictureBox1.CreateGraphics.DrawRectangle(New Pen(Color.FromArgb(255, 255, 255)), l, r, breite \ 2, höhe \ 2)
+        PictureBox1.CreateGraphics.DrawRectangle(New Pen(Color.FromArgb(255, 255, 255)), links, oben, breite \ 2, höhe \ 2)
     End Sub
 
     Private Sub PictureBox1_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox1.MouseMove
         If press = 1 Then
-            l = e.X
-            r = e.Y
+            links = e.X
+            oben = e.Y
             Timer1.Enabled = True
             ' Setting the image repaints the box and wipes the previous frame. The timer then
             ' draws the frame again 50 ms later, after that repaint.
             PictureBox1.Image = bmp
-            PictureBox1.CreateGraphics.DrawRectangle(New Pen(Color.FromArgb(255, 255, 255)), l, r, breite \ 2, höhe \ 2)
+            PictureBox1.CreateGraphics.DrawRectangle(New Pen(Color.FromArgb(255, 255, 255)), links, oben, breite \ 2, höhe \ 2)
         End If
     End Sub
 
@@ -525,17 +525,17 @@ Public Class Form1
         ' TextBox6.
         zoomflag = 1
 
-        ' These are the same mappings rechne uses (column k gives a = k*zoom + offset), so the
-        ' clicked pixel becomes the new corner. Example: l = 200, zoom 0,008, offset -8 gives
+        ' These are the same mappings rechne uses (column k gives a = k*zoom + xoffset), so the
+        ' clicked pixel becomes the new corner. Example: links = 200, zoom 0,008, xoffset -8 gives
         ' -6.4.
-        xneu = l * (zoom) + offset
-        yneu = r * (zoom) + xoffset
+        xneu = links * zoom + xoffset
+        yneu = oben * zoom + yoffset
         TextBox11.Text = CStr(xneu)
         TextBox12.Text = CStr(yneu)
     End Sub
 
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
-        PictureBox1.CreateGraphics.DrawRectangle(New Pen(Color.FromArgb(255, 255, 255)), l, r, breite \ 2, höhe \ 2)
+        PictureBox1.CreateGraphics.DrawRectangle(New Pen(Color.FromArgb(255, 255, 255)), links, oben, breite \ 2, höhe \ 2)
         Timer1.Enabled = False
     End Sub
     Private Sub paste()
@@ -546,13 +546,13 @@ Public Class Form1
         ende = 1
     End Sub
     ''' <summary>
-    ''' Reads array4 at the current loop position of rechne, so it is only meaningful while that
+    ''' Reads farbwerte at the current loop position of rechne, so it is only meaningful while that
     ''' loop runs. Values fold into the 256-entry palette. Example: 300 uses entry 45 and 600 uses
     ''' entry 88.
     ''' </summary>
     Private Sub zeichne()
 
-        farbwert = array4(xxx, yyy)
+        farbwert = farbwerte(zeile, spalte)
 
         If farbwert < 255 Then
             rot = farbarray(farbwert, 1)
@@ -570,22 +570,22 @@ Public Class Form1
             blau = farbarray(farbwert - 512, 3)
         End If
         Using pinsel As New SolidBrush(Color.FromArgb(rot, grün, blau)), grafik As Graphics = PictureBox1.CreateGraphics
-            grafik.FillRectangle(pinsel, New Rectangle(CInt(yyy), CInt(xxx), 1, 1))
+            grafik.FillRectangle(pinsel, New Rectangle(CInt(spalte), CInt(zeile), 1, 1))
         End Using
         ' For mode 6 rechne has already written bmp with its own colours.
-        If graphmode < 6 Then bmp.SetPixel(CInt(yyy), CInt(xxx), Color.FromArgb(255, rot, grün, blau))
+        If graphmode < 6 Then bmp.SetPixel(CInt(spalte), CInt(zeile), Color.FromArgb(255, rot, grün, blau))
     End Sub
     ''' <summary>
-    ''' Repaints every pixel from array4 through the current palette, so loading a new palette and
-    ''' calling this recolours without recalculating.
+    ''' Repaints every pixel from farbwerte through the current palette, so loading a new palette
+    ''' and calling this recolours without recalculating.
     ''' </summary>
     Private Sub auslese()
         Application.DoEvents()
         PictureBox1.CreateGraphics.Clear(Color.Black)
         PictureBox1.Image = bmp
-        For xxx = 1 To höhe
-            For yyy = 1 To breite
-                farbwert = array4(xxx, yyy)
+        For zeile = 1 To höhe
+            For spalte = 1 To breite
+                farbwert = farbwerte(zeile, spalte)
 
                 If farbwert < 255 Then
                     rot = farbarray(farbwert, 1)
@@ -602,9 +602,9 @@ Public Class Form1
                     grün = farbarray(farbwert - 512, 2)
                     blau = farbarray(farbwert - 512, 3)
                 End If
-                bmp.SetPixel(CInt(yyy), CInt(xxx), Color.FromArgb(255, rot, grün, blau))
-            Next yyy
-        Next xxx
+                bmp.SetPixel(CInt(spalte), CInt(zeile), Color.FromArgb(255, rot, grün, blau))
+            Next spalte
+        Next zeile
         PictureBox1.Image = bmp
     End Sub
 
