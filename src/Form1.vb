@@ -200,13 +200,12 @@ Public Class Form1
                     ' low byte times mixblue gives blue, each capped at 255. Example: 1000 with
                     ' mixes 1,3,2 gives red 232, green 9, blue 46.
                     puffer = farbfaktor * trigger
-                    peffer = puffer
-                    If peffer > 65000 Then peffer = 65000
-                    grün = Int(peffer / 256) * mixgreen
+                    If puffer > 65000 Then puffer = 65000
+                    grün = Int(puffer / 256) * mixgreen
                     If grün > 255 Then grün = 255
-                    rot = (peffer - 256 * Int(peffer / 256)) * mixred
+                    rot = (puffer - 256 * Int(puffer / 256)) * mixred
                     If rot > 255 Then rot = 255
-                    blau = (255 - (peffer - 256 * Int(peffer / 256))) * mixblue
+                    blau = (255 - (puffer - 256 * Int(puffer / 256))) * mixblue
                     If blau > 255 Then blau = 255
                     If blau < 0 Then blau = 0
 
@@ -621,8 +620,7 @@ Public Class Form1
     End Sub
     Dim color_offset As Integer
     Dim modulo_gain As Object = 2000
-    Dim puffer As Double
-    Dim peffer As Integer
+    Dim puffer As Integer
     Dim mixred As Integer = 1
     Dim mixgreen As Integer = 3
     Dim mixblue As Integer = 2
