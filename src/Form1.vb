@@ -230,10 +230,10 @@ Public Class Form1
             ' previous column.
             b = 0
             v = 0
-            ' Each column adds 12000/breite so the bar reaches its Maximum of 12000 after the last
+            ' Each column adds Maximum/breite so the bar reaches its Maximum of 12000 after the last
             ' column. Math.Min stops rounding from overshooting. Example: breite 700 adds 17 per
             ' column and ends at 11900.
-            ProgressBar1.Value = Math.Min(ProgressBar1.Maximum, ProgressBar1.Value + CInt(12000 / breite))
+            ProgressBar1.Value = Math.Min(ProgressBar1.Maximum, ProgressBar1.Value + CInt(ProgressBar1.Maximum / breite))
         Next spalte
 
         TextBox14.Text = CStr(höhe * zoom)
@@ -255,16 +255,16 @@ Public Class Form1
     End Sub
 
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        TextBox1.Text = CInt(12)
-        TextBox2.Text = CInt(800)
-        TextBox3.Text = CInt(400)
-        TextBox4.Text = CInt(0)
+        TextBox1.Text = 12
+        TextBox2.Text = 800
+        TextBox3.Text = 400
+        TextBox4.Text = 0
         TextBox6.Text = CStr(0.008)
-        TextBox7.Text = CInt(2000)
-        TextBox5.Text = CInt(200)
-        TextBox8.Text = CInt(8)
-        TextBox11.Text = CInt(-8)
-        TextBox12.Text = CInt(0)
+        TextBox7.Text = 2000
+        TextBox5.Text = 200
+        TextBox8.Text = 8
+        TextBox11.Text = -8
+        TextBox12.Text = 0
         pfad = "C:\data\color1.dat"
         TextBox9.Text = 1
         TextBox10.Text = 3
@@ -285,7 +285,7 @@ Public Class Form1
         Label20.BackColor = Color.ForestGreen
         Label21.BackColor = Color.ForestGreen
         Label33.BackColor = Color.ForestGreen
-        TextBox8.Text = CInt(8)
+        TextBox8.Text = 8
     End Sub
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
@@ -297,7 +297,7 @@ Public Class Form1
         Label20.BackColor = Color.ForestGreen
         Label21.BackColor = Color.ForestGreen
         Label33.BackColor = Color.ForestGreen
-        TextBox8.Text = CInt(8)
+        TextBox8.Text = 8
     End Sub
 
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
@@ -309,7 +309,7 @@ Public Class Form1
         Label20.BackColor = Color.ForestGreen
         Label21.BackColor = Color.ForestGreen
         Label33.BackColor = Color.ForestGreen
-        TextBox8.Text = CInt(8)
+        TextBox8.Text = 8
     End Sub
     Private Sub Button15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button15.Click
         graphmode = 3
@@ -320,7 +320,7 @@ Public Class Form1
         Label20.BackColor = Color.ForestGreen
         Label21.BackColor = Color.ForestGreen
         Label33.BackColor = Color.ForestGreen
-        TextBox8.Text = CInt(8)
+        TextBox8.Text = 8
     End Sub
     Private Sub Button17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button17.Click
         graphmode = 4
@@ -331,7 +331,7 @@ Public Class Form1
         Label20.BackColor = Color.GreenYellow
         Label21.BackColor = Color.ForestGreen
         Label33.BackColor = Color.ForestGreen
-        TextBox8.Text = CInt(8)
+        TextBox8.Text = 8
     End Sub
 
     Private Sub Button19_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button19.Click
@@ -343,7 +343,7 @@ Public Class Form1
         Label20.BackColor = Color.ForestGreen
         Label21.BackColor = Color.GreenYellow
         Label33.BackColor = Color.ForestGreen
-        TextBox8.Text = CInt(8)
+        TextBox8.Text = 8
     End Sub
     Private Sub Button20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button20.Click
         graphmode = 6
@@ -356,7 +356,7 @@ Public Class Form1
         Label33.BackColor = Color.GreenYellow
         ' Mode 6 needs a much larger gain, and it only draws in pixel-by-pixel display, so both
         ' are set here.
-        TextBox8.Text = CInt(1500)
+        TextBox8.Text = 1500
         darstellung = +1
         Label9.BackColor = Color.YellowGreen
     End Sub
@@ -501,7 +501,7 @@ Public Class Form1
         oben = e.Y
         PictureBox1.Image = bmp
         Timer1.Enabled = True
-        PictureBox1.CreateGraphics.DrawRectangle(New Pen(Color.FromArgb(255, 255, 255)), links, oben, breite \ 2, höhe \ 2)
+        PictureBox1.CreateGraphics.DrawRectangle(New Pen(Color.White), links, oben, breite \ 2, höhe \ 2)
     End Sub
 
     Private Sub PictureBox1_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox1.MouseMove
@@ -512,7 +512,7 @@ Public Class Form1
             ' Setting the image repaints the box and wipes the previous frame. The timer then
             ' draws the frame again 50 ms later, after that repaint.
             PictureBox1.Image = bmp
-            PictureBox1.CreateGraphics.DrawRectangle(New Pen(Color.FromArgb(255, 255, 255)), links, oben, breite \ 2, höhe \ 2)
+            PictureBox1.CreateGraphics.DrawRectangle(New Pen(Color.White), links, oben, breite \ 2, höhe \ 2)
         End If
     End Sub
 
@@ -534,7 +534,7 @@ Public Class Form1
     End Sub
 
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
-        PictureBox1.CreateGraphics.DrawRectangle(New Pen(Color.FromArgb(255, 255, 255)), links, oben, breite \ 2, höhe \ 2)
+        PictureBox1.CreateGraphics.DrawRectangle(New Pen(Color.White), links, oben, breite \ 2, höhe \ 2)
         Timer1.Enabled = False
     End Sub
     Private Sub paste()

@@ -1,13 +1,13 @@
 Public Class Form2
 
     Private Sub Form2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        TextBox1.Text = CInt(0)
-        TextBox2.Text = CInt(0)
-        TextBox3.Text = CInt(0)
-        TextBox4.Text = CInt(255)
-        TextBox5.Text = CInt(255)
-        TextBox6.Text = CInt(255)
-        TextBox7.Text = CInt(1)
+        TextBox1.Text = 0
+        TextBox2.Text = 0
+        TextBox3.Text = 0
+        TextBox4.Text = 255
+        TextBox5.Text = 255
+        TextBox6.Text = 255
+        TextBox7.Text = 1
     End Sub
 
     ''' <summary>
